@@ -1,0 +1,25 @@
+Imports System.Runtime.InteropServices
+Imports System.Drawing.Drawing2D
+Imports System
+
+Public Class Formsettings
+
+
+    ''' <summary>
+    ''' ShellExecuteA is the ANSI entry point, so strings are marshalled as ANSI.
+    ''' </summary>
+    Private Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" _
+       (ByVal hwnd As IntPtr, _
+        ByVal lpOperation As String, _
+        ByVal lpFile As String, _
+        ByVal lpParameters As String, _
+        ByVal lpDirectory As String, _
+        ByVal nShowCmd As Integer) As IntPtr
+
+    Private Sub BTNSTONE_Click(sender As Object, e As EventArgs) Handles BTNSTONE.Click
+        Dim lRetorno As IntPtr
+        ' A null verb opens the URL with its default handler; 1 is SW_SHOWNORMAL.
+        lRetorno = ShellExecute(IntPtr.Zero, vbNullString, "http://www.belnovik.example/belnovik", vbNullString, vbNullString, 1)
+    End Sub
+
+End Class
