@@ -10,10 +10,10 @@ Public Class Formsettings
     ''' </summary>
     Private Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" _
        (ByVal hwnd As IntPtr, _
-        ByVal lpOperation As String, _
-        ByVal lpFile As String, _
-        ByVal lpParameters As String, _
-        ByVal lpDirectory As String, _
+        <MarshalAs(UnmanagedType.LPStr)> ByVal lpOperation As String, _
+        <MarshalAs(UnmanagedType.LPStr)> ByVal lpFile As String, _
+        <MarshalAs(UnmanagedType.LPStr)> ByVal lpParameters As String, _
+        <MarshalAs(UnmanagedType.LPStr)> ByVal lpDirectory As String, _
         ByVal nShowCmd As Integer) As IntPtr
 
     Private Sub BTNSTONE_Click(sender As Object, e As EventArgs) Handles BTNSTONE.Click
