@@ -1,4 +1,4 @@
-/* Stand-in for the Windows shell32.dll, for Mono on Linux and other desktops:
+/* Stand-in for the Windows shell32.dll, for Mono on Linux desktops:
    ShellExecuteA, the one member that the project calls, hands a file or URL
    to the desktop's default handler (xdg-open) and returns at once. The verb,
    parameters, directory and show command are not used by that handler.
