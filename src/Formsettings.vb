@@ -17,9 +17,8 @@ Public Class Formsettings
         ByVal nShowCmd As Integer) As IntPtr
 
     Private Sub BTNSTONE_Click(sender As Object, e As EventArgs) Handles BTNSTONE.Click
-        Dim lRetorno As IntPtr
         ' A null verb opens the URL with its default handler; 1 is SW_SHOWNORMAL.
-        lRetorno = ShellExecute(IntPtr.Zero, vbNullString, "http://www.belnovik.example/belnovik", vbNullString, vbNullString, 1)
+        ShellExecute(IntPtr.Zero, vbNullString, "http://www.belnovik.example/belnovik", vbNullString, vbNullString, 1)
     End Sub
 
 End Class
